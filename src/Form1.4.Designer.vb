@@ -1,0 +1,60 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents K15 As System.Windows.Forms.Button
+    Friend WithEvents L15 As System.Windows.Forms.Button
+    Friend WithEvents A15 As System.Windows.Forms.Button
+    Friend WithEvents M15 As System.Windows.Forms.Button
+    Friend WithEvents N15 As System.Windows.Forms.Button
+    Friend WithEvents O15 As System.Windows.Forms.Button
+    Friend WithEvents P15 As System.Windows.Forms.Button
+    Friend WithEvents B15 As System.Windows.Forms.Button
+    Friend WithEvents C14 As System.Windows.Forms.Button
+    Friend WithEvents D14 As System.Windows.Forms.Button
+    Friend WithEvents E14 As System.Windows.Forms.Button
+    Friend WithEvents F14 As System.Windows.Forms.Button
+    Friend WithEvents G14 As System.Windows.Forms.Button
+    Friend WithEvents H14 As System.Windows.Forms.Button
+    Friend WithEvents I14 As System.Windows.Forms.Button
+    Friend WithEvents J14 As System.Windows.Forms.Button
+    Friend WithEvents K14 As System.Windows.Forms.Button
+    Friend WithEvents L14 As System.Windows.Forms.Button
+    Friend WithEvents A14 As System.Windows.Forms.Button
+    Friend WithEvents M14 As System.Windows.Forms.Button
+    Friend WithEvents N14 As System.Windows.Forms.Button
+    Friend WithEvents O14 As System.Windows.Forms.Button
+    Friend WithEvents P14 As System.Windows.Forms.Button
+    Friend WithEvents B14 As System.Windows.Forms.Button
+    Friend WithEvents C13 As System.Windows.Forms.Button
+    Friend WithEvents D13 As System.Windows.Forms.Button
+    Friend WithEvents E13 As System.Windows.Forms.Button
+    Friend WithEvents F13 As System.Windows.Forms.Button
+    Friend WithEvents G13 As System.Windows.Forms.Button
+    Friend WithEvents H13 As System.Windows.Forms.Button
+    Friend WithEvents I13 As System.Windows.Forms.Button
+    Friend WithEvents J13 As System.Windows.Forms.Button
+    Friend WithEvents K13 As System.Windows.Forms.Button
+    Friend WithEvents L13 As System.Windows.Forms.Button
+    Friend WithEvents A13 As System.Windows.Forms.Button
+    Friend WithEvents M13 As System.Windows.Forms.Button
+    Friend WithEvents N13 As System.Windows.Forms.Button
+    Friend WithEvents O13 As System.Windows.Forms.Button
+    Friend WithEvents P13 As System.Windows.Forms.Button
+    Friend WithEvents B13 As System.Windows.Forms.Button
+    Friend WithEvents C12 As System.Windows.Forms.Button
+    Friend WithEvents D12 As System.Windows.Forms.Button
+    Friend WithEvents E12 As System.Windows.Forms.Button
+    Friend WithEvents F12 As System.Windows.Forms.Button
+    Friend WithEvents G12 As System.Windows.Forms.Button
+    Friend WithEvents H12 As System.Windows.Forms.Button
+    Friend WithEvents I12 As System.Windows.Forms.Button
+    Friend WithEvents J12 As System.Windows.Forms.Button
+    Friend WithEvents K12 As System.Windows.Forms.Button
+    Friend WithEvents L12 As System.Windows.Forms.Button
+    Friend WithEvents A12 As System.Windows.Forms.Button
+    Friend WithEvents M12 As System.Windows.Forms.Button
+    Friend WithEvents N12 As System.Windows.Forms.Button
+    Friend WithEvents O12 As System.Windows.Forms.Button
+    Friend WithEvents P12 As System.Windows.Forms.Button
+
+End Class
