@@ -148,6 +148,19 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub SavingBackToTheLoadedFileKeepsTheChange()
+        File.WriteAllLines(path, Enumerable.Repeat("2", 256))
+        Load()
+        Place(f, f.GreenRadio, "C5")
+        Save()
+        Dim lines = File.ReadAllLines(path)
+        File.Delete(path)
+        Assert.Equal(256, lines.Length)
+        Assert.Equal("3", lines(2 * 16 + 4))
+        Assert.Equal(255, lines.Count(Function(l) l = "2"))
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheMainAndTheSettingsWindows()
         f.HelpToolStripMenuItem.PerformClick()
         Dim window = Settings()
