@@ -35,22 +35,15 @@ Public Class RunRuleTests
         Assert.Equal(1, Count(f, Color.Red))
     End Sub
 
-    <Fact>
-    Public Sub BlueBesideThreeRedsStays()
-        MoveChances("0", "100", "100")
-        Place(f, f.RedRadio, "G7", "H7", "I7")
-        Place(f, f.BlueRadio, "H8")
+    <Theory>
+    <InlineData("Blue", "Red", "0", "100", "100")>
+    <InlineData("Green", "Blue", "100", "0", "100")>
+    Public Sub AgentBesideThreeOfTheColourItSeeksStays(agent As String, sought As String, red As String, blue As String, green As String)
+        MoveChances(red, blue, green)
+        Place(f, CType(f.Controls(sought & "Radio"), RadioButton), "G7", "H7", "I7")
+        Place(f, CType(f.Controls(agent & "Radio"), RadioButton), "H8")
         Run(f, 1)
-        AssertColour(Color.Blue, "H8")
-    End Sub
-
-    <Fact>
-    Public Sub GreenBesideThreeBluesStays()
-        MoveChances("100", "0", "100")
-        Place(f, f.BlueRadio, "G7", "H7", "I7")
-        Place(f, f.GreenRadio, "H8")
-        Run(f, 1)
-        AssertColour(Color.Green, "H8")
+        AssertColour(Color.FromName(agent), "H8")
     End Sub
 
     <Fact>
