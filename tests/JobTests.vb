@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports Microsoft.VisualBasic.ApplicationServices
-
 ''' <summary>One test a job, each through Form1 as the program joins it.</summary>
 Public Class JobTests
     Inherits FormTest

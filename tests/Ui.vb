@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives a shown Form1 the way a user does: radios, clicks on cells, buttons and menus. Modal
 ''' message boxes and file dialogs are answered by a Timer that finds them in
@@ -48,8 +46,9 @@ Friend Module Ui
 
     ''' <summary>
     ''' Runs the action while a Timer presses, in turn, the button with each given text on the
-    ''' modal window then open. Returns each answered window as its caption, a line break and,
-    ''' for a message box, its text.
+    ''' modal window then open. The press is posted, so a box that it opens is answered on a later
+    ''' tick. Returns each answered window as its caption, a line break and, for a message box, its
+    ''' text.
     ''' </summary>
     Friend Function Answering(action As Action, ParamArray answers() As String) As List(Of String)
         Dim seen As New List(Of String)
