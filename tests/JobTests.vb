@@ -4,10 +4,10 @@ Public Class JobTests
 
     Private ReadOnly path As String = IO.Path.Combine(IO.Path.GetTempPath(), "summitsim-" & Guid.NewGuid().ToString("N") & ".txt")
 
-    Private Function Save() As List(Of String)
+    Private Sub Save()
         f.SaveFileDialog1.FileName = path
-        Return Answering(Sub() f.SaveMenu.PerformClick(), If(File.Exists(path), {"Save", "OK"}, {"Save"}))
-    End Function
+        Answering(Sub() f.SaveMenu.PerformClick(), If(File.Exists(path), {"Save", "OK"}, {"Save"}))
+    End Sub
 
     Private Sub Load()
         f.OpenFileDialog1.FileName = path
