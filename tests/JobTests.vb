@@ -118,10 +118,16 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub CancellingSaveWritesNothing()
+    Public Sub CancellingSaveWritesNothingAndAFailedSaveSaysSo()
         f.SaveFileDialog1.FileName = path
         Answering(Sub() f.SaveMenu.PerformClick(), "Cancel")
         Assert.False(File.Exists(path))
+
+        Using File.Open(path, FileMode.Create, FileAccess.Write, FileShare.None)
+            Dim seen = Answering(Sub() f.SaveMenu.PerformClick(), "Save", "OK", "OK")
+            Assert.StartsWith("Save Error" & vbLf & "The grid was not saved.", seen.Last())
+        End Using
+        File.Delete(path)
     End Sub
 
     <Fact>

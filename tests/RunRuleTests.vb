@@ -47,13 +47,20 @@ Public Class RunRuleTests
     End Sub
 
     <Fact>
-    Public Sub UnhappyGreenWithNoVacantNeighbourStays()
+    Public Sub UnhappyAgentWithNoVacantCellInReachStays()
         MoveChances("0", "100", "100")
         Place(f, f.RedRadio, "G7", "H7", "I7", "G8", "I8", "G9", "H9", "I9")
         Place(f, f.GreenRadio, "H8")
         Run(f, 1)
         AssertColour(Color.Green, "H8")
         Assert.Equal(8, Count(f, Color.Red))
+
+        MoveChances("100", "100", "100")
+        Place(f, f.BlueRadio, (From letter In Letters From row In Enumerable.Range(1, 16) Select letter & row).ToArray())
+        Place(f, f.RedRadio, "H8")
+        Run(f, 1)
+        AssertColour(Color.Red, "H8")
+        Assert.Equal(255, Count(f, Color.Blue))
     End Sub
 
     <Fact>
