@@ -7,7 +7,7 @@ Partial Class Form1
     Friend WithEvents SaveMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RulesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VacantRadio As System.Windows.Forms.RadioButton
     Friend WithEvents RedRadio As System.Windows.Forms.RadioButton
     Friend WithEvents BlueRadio As System.Windows.Forms.RadioButton

@@ -13,7 +13,7 @@ Partial Class Form1
         Me.SaveMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitMenu = New System.Windows.Forms.ToolStripMenuItem
         Me.RulesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.VacantRadio = New System.Windows.Forms.RadioButton
         Me.RedRadio = New System.Windows.Forms.RadioButton
@@ -292,7 +292,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.RulesToolStripMenuItem, Me.HelpToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.RulesToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(517, 24)
@@ -330,11 +330,11 @@ Partial Class Form1
         Me.RulesToolStripMenuItem.Size = New System.Drawing.Size(45, 20)
         Me.RulesToolStripMenuItem.Text = "Rules"
         '
-        'HelpToolStripMenuItem
+        'SettingsToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
-        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(58, 20)
-        Me.HelpToolStripMenuItem.Text = "Settings"
+        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
+        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(58, 20)
+        Me.SettingsToolStripMenuItem.Text = "Settings"
         '
         'AboutToolStripMenuItem
         '

@@ -85,7 +85,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub SettingsAreAppliedByRunAndDefaultsComeBack()
-        f.HelpToolStripMenuItem.PerformClick()
+        f.SettingsToolStripMenuItem.PerformClick()
         Assert.True(Settings().Visible)
         Settings().TxtRedMoveSet.Text = "0"
         Settings().CloseForm2.PerformClick()
@@ -94,7 +94,7 @@ Public Class JobTests
         Run(f, 1)
         Assert.Equal(Color.Red, Cell(f, "P16").BackColor)
 
-        f.HelpToolStripMenuItem.PerformClick()
+        f.SettingsToolStripMenuItem.PerformClick()
         Settings().DefaultRestore.PerformClick()
         Dim restored = Settings()
         Assert.Equal({"100", "50", "50", "3", "3", "3"}, {restored.TxtRedMoveSet.Text, restored.TxtBlueMoveSet.Text, restored.TxtGreenMoveSet.Text, restored.TxtRedHappy.Text, restored.TxtBlueHappy.Text, restored.TxtGreenHappy.Text})
@@ -164,7 +164,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ExitClosesTheMainAndTheSettingsWindows()
-        f.HelpToolStripMenuItem.PerformClick()
+        f.SettingsToolStripMenuItem.PerformClick()
         Dim window = Settings()
         f.ExitMenu.PerformClick()
         Assert.True(f.IsDisposed)
