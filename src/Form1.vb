@@ -151,7 +151,7 @@ Partial Public Class Form1
     ''' These counters are form fields, so they keep their values from one event to the next until
     ''' code resets them. As Integers they can hold at most 2,147,483,647.
     ''' </summary>
-    Dim Iteration As Integer, HappyCount As Integer, IntRunCount As Integer, RunLoop As Integer, LoopCount As Integer, YLoop As Integer
+    Dim Iteration As Integer, HappyCount As Integer, IntRunCount As Integer, RunLoop As Integer, YLoop As Integer
     ''' <summary>
     ''' XLoop and YLoop, along with the move coordinates, are form fields, not locals. Every method
     ''' that uses them shares them, and their values last between calls. If a method that uses XLoop
@@ -173,7 +173,5 @@ Partial Public Class Form1
     ''' is a String too. Both hold Nothing until they are assigned.
     ''' </summary>
     Dim strRuleString, strAboutString As String
-
-    Dim tempVal As Integer
 
 End Class
