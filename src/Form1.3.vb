@@ -10,7 +10,7 @@ Partial Public Class Form1
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The writer is tested for Nothing because a session may never have opened an output file.
         ' In that case closing the window does nothing here.
-        If (Not (dataStreamWriter Is Nothing)) Then
+        If Not dataStreamWriter Is Nothing Then
             dataStreamWriter.Close()
         End If
     End Sub
