@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " py Code "
+#Region " Cell Click Code "
 
     ''' <summary>
     ''' Handler for H9's Click. It stores the code of the selected option in H9Value and paints H9
