@@ -1,7 +1,5 @@
 Imports Microsoft.VisualBasic
 Imports System
-Imports System.Object
-Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
