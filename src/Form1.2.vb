@@ -1,15 +1,13 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' Bounds are inclusive upper limits, so (15, 15) makes the 16-by-16 grid, indexed 0 to 15.
     ''' </summary>
     Dim AgentArray(15, 15) As Button
 
     ''' <summary>
-    ''' Likewise six green and ten blue counters.
+    ''' The neighbour offsets that green (six) and blue (ten) agents move by, filled in Form1_Load.
     ''' </summary>
     Dim GreenCheck(5) As Integer
     Dim BlueCheck(9) As Integer
